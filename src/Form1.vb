@@ -25,6 +25,11 @@ Public Class Form1
         Application.Exit()
     End Sub
 
+    Private Sub SiticoneCircleButton2_Click(sender As Object, e As EventArgs) Handles SiticoneCircleButton2.Click
+        ' The form has no border, so this button is the only built-in way to minimize it.
+        WindowState = FormWindowState.Minimized
+    End Sub
+
     Private Sub SiticoneCircleButton3_Click(sender As Object, e As EventArgs) Handles SiticoneCircleButton3.Click
         ' 25 is the panel's MinimumSize, so this is true whenever the sidebar is open at all.
         If SideBarPanel.Width > 25 Then
