@@ -173,6 +173,8 @@ Namespace Global.TradeWright.UI.Forms
             For i = TabCount - 1 To 0 Step -1
                 If CloserRect(i).Contains(e.Location) Then
                     Dim page = TabPages(i)
+                    ' Select a neighbour first: Mono leaves the page hidden when it selects one itself.
+                    If i = SelectedIndex AndAlso TabCount > 1 Then SelectedIndex = If(i = TabCount - 1, i - 1, i + 1)
                     TabPages.Remove(page)
                     page.Dispose()
                     Return
