@@ -23,13 +23,14 @@ Public Class Form1Tests
         Return form
     End Function
 
-    Private Shared Sub ClickAndWait(button As Button, view As Microsoft.Web.WebView2.WinForms.WebView2, host As String)
+    ''' <summary>Clicks a sidebar button and waits until WebView22's navigation has completed.</summary>
+    Private Shared Sub ClickAndWait(button As Button, host As String)
         Dim form = DirectCast(button.FindForm(), Form1)
         form.Label1.Text = ""
         button.PerformClick()
         Assert.True(PumpUntil(Function() form.Label1.Text <> ""))
         Assert.Equal(host, form.Label1.Text)
-        Assert.Equal(host, view.Source.Host)
+        Assert.Equal(host, form.WebView22.Source.Host)
     End Sub
 
     <Fact>
@@ -97,22 +98,22 @@ Public Class Form1Tests
     <Fact>
     Public Sub SidebarShortcuts_SendTheSidebarViewToEachSite()
         Using form = OpenForm()
-            ClickAndWait(form.SiticoneCircleButton9, form.WebView22, "www.instagram.com")
-            ClickAndWait(form.SiticoneCircleButton10, form.WebView22, "www.youtube.com")
-            ClickAndWait(form.SiticoneCircleButton11, form.WebView22, "www.x.com")
-            ClickAndWait(form.SiticoneCircleButton12, form.WebView22, "www.tiktok.com")
-            ClickAndWait(form.SiticoneCircleButton5, form.WebView22, "discord.com")
+            ClickAndWait(form.SiticoneCircleButton9, "www.instagram.com")
+            ClickAndWait(form.SiticoneCircleButton10, "www.youtube.com")
+            ClickAndWait(form.SiticoneCircleButton11, "www.x.com")
+            ClickAndWait(form.SiticoneCircleButton12, "www.tiktok.com")
+            ClickAndWait(form.SiticoneCircleButton5, "discord.com")
         End Using
     End Sub
 
     <Fact>
     Public Sub SidebarBackForwardReload_MoveThroughWhatTheShortcutsVisited()
         Using form = OpenForm()
-            ClickAndWait(form.SiticoneCircleButton10, form.WebView22, "www.youtube.com")
-            ClickAndWait(form.SiticoneCircleButton11, form.WebView22, "www.x.com")
-            ClickAndWait(form.SiticoneCircleButton6, form.WebView22, "www.youtube.com")
-            ClickAndWait(form.SiticoneCircleButton7, form.WebView22, "www.x.com")
-            ClickAndWait(form.SiticoneCircleButton8, form.WebView22, "www.x.com")
+            ClickAndWait(form.SiticoneCircleButton10, "www.youtube.com")
+            ClickAndWait(form.SiticoneCircleButton11, "www.x.com")
+            ClickAndWait(form.SiticoneCircleButton6, "www.youtube.com")
+            ClickAndWait(form.SiticoneCircleButton7, "www.x.com")
+            ClickAndWait(form.SiticoneCircleButton8, "www.x.com")
         End Using
     End Sub
 
