@@ -31,8 +31,8 @@ Public Class Form1
     End Sub
 
     Private Sub SiticoneCircleButton3_Click(sender As Object, e As EventArgs) Handles SiticoneCircleButton3.Click
-        ' 25 is the panel's MinimumSize, so this is true whenever the sidebar is open at all.
-        If SideBarPanel.Width > 25 Then
+        ' This is true whenever the sidebar is open at all.
+        If SideBarPanel.Width > SideBarPanel.MinimumSize.Width Then
             TimerPanelDecrease.Enabled = True
         Else
             TimerPanelIncrease.Enabled = True
@@ -41,7 +41,7 @@ Public Class Form1
     End Sub
 
     Private Sub TimerPanelIncrease_Tick(sender As Object, e As EventArgs) Handles TimerPanelIncrease.Tick
-        If SideBarPanel.Width < 1400 Then
+        If SideBarPanel.Width < SideBarPanel.MaximumSize.Width Then
             ' The large step relies on MaximumSize (1400) clamping Width, so one tick jumps
             ' straight to full width and the next tick stops the timer.
             SideBarPanel.Width += 500000000
@@ -51,7 +51,7 @@ Public Class Form1
     End Sub
 
     Private Sub TimerPanelDecrease_Tick(sender As Object, e As EventArgs) Handles TimerPanelDecrease.Tick
-        If SideBarPanel.Width > 25 Then
+        If SideBarPanel.Width > SideBarPanel.MinimumSize.Width Then
             ' MinimumSize (25) clamps this, so the panel collapses in one tick instead of going
             ' negative.
             SideBarPanel.Width -= 500000000
